@@ -1,0 +1,346 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+Partial Public Class Form1
+	Inherits System.Windows.Forms.Form
+    ''' <summary>
+    ''' Puts the starting picture on all 24 tiles from the set that TileGraphics selects. Values 1
+    ''' to 6 pick Form_G_1 to Form_G_6. For example, TileGraphics = 4 gives pic_17 the image of
+    ''' Form_G_4.pic_17. Any other value matches no branch, so every tile keeps the image it already
+    ''' had and nothing signals it. Each block sets only its own tile, so the order of the blocks
+    ''' does not change the result.
+    ''' </summary>
+    Public Sub Display_Initial_Tiles()
+        If TileGraphics = 1 Then
+            ' Tile N always takes box N of the set form, never another index. A set form that
+            ' lacked any of pic_01 to pic_24 would stop this method from compiling.
+            pic_01.Image = Form_G_1.pic_01.Image
+        ElseIf TileGraphics = 2 Then
+            pic_01.Image = Form_G_2.pic_01.Image
+        ElseIf TileGraphics = 3 Then
+            pic_01.Image = Form_G_3.pic_01.Image
+        ElseIf TileGraphics = 4 Then
+            pic_01.Image = Form_G_4.pic_01.Image
+        ElseIf TileGraphics = 5 Then
+            pic_01.Image = Form_G_5.pic_01.Image
+        ElseIf TileGraphics = 6 Then
+            pic_01.Image = Form_G_6.pic_01.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_01.Image = Form_G_1.pic_01.Image
+        ElseIf TileGraphics = 2 Then
+            pic_01.Image = Form_G_2.pic_01.Image
+        ElseIf TileGraphics = 3 Then
+            pic_01.Image = Form_G_3.pic_01.Image
+        ElseIf TileGraphics = 4 Then
+            pic_01.Image = Form_G_4.pic_01.Image
+        ElseIf TileGraphics = 5 Then
+            pic_01.Image = Form_G_5.pic_01.Image
+        ElseIf TileGraphics = 6 Then
+            pic_01.Image = Form_G_6.pic_01.Image
+        End If
+        ' Each block below follows the pattern of tile 1 for the next tile: six branches, one per
+        ' set form.
+        If TileGraphics = 1 Then
+            pic_02.Image = Form_G_1.pic_02.Image
+        ElseIf TileGraphics = 2 Then
+            pic_02.Image = Form_G_2.pic_02.Image
+        ElseIf TileGraphics = 3 Then
+            pic_02.Image = Form_G_3.pic_02.Image
+        ElseIf TileGraphics = 4 Then
+            pic_02.Image = Form_G_4.pic_02.Image
+        ElseIf TileGraphics = 5 Then
+            pic_02.Image = Form_G_5.pic_02.Image
+        ElseIf TileGraphics = 6 Then
+            pic_02.Image = Form_G_6.pic_02.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_03.Image = Form_G_1.pic_03.Image
+        ElseIf TileGraphics = 2 Then
+            pic_03.Image = Form_G_2.pic_03.Image
+        ElseIf TileGraphics = 3 Then
+            pic_03.Image = Form_G_3.pic_03.Image
+        ElseIf TileGraphics = 4 Then
+            pic_03.Image = Form_G_4.pic_03.Image
+        ElseIf TileGraphics = 5 Then
+            pic_03.Image = Form_G_5.pic_03.Image
+        ElseIf TileGraphics = 6 Then
+            pic_03.Image = Form_G_6.pic_03.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_04.Image = Form_G_1.pic_04.Image
+        ElseIf TileGraphics = 2 Then
+            pic_04.Image = Form_G_2.pic_04.Image
+        ElseIf TileGraphics = 3 Then
+            pic_04.Image = Form_G_3.pic_04.Image
+        ElseIf TileGraphics = 4 Then
+            pic_04.Image = Form_G_4.pic_04.Image
+        ElseIf TileGraphics = 5 Then
+            pic_04.Image = Form_G_5.pic_04.Image
+        ElseIf TileGraphics = 6 Then
+            pic_04.Image = Form_G_6.pic_04.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_05.Image = Form_G_1.pic_05.Image
+        ElseIf TileGraphics = 2 Then
+            pic_05.Image = Form_G_2.pic_05.Image
+        ElseIf TileGraphics = 3 Then
+            pic_05.Image = Form_G_3.pic_05.Image
+        ElseIf TileGraphics = 4 Then
+            pic_05.Image = Form_G_4.pic_05.Image
+        ElseIf TileGraphics = 5 Then
+            pic_05.Image = Form_G_5.pic_05.Image
+        ElseIf TileGraphics = 6 Then
+            pic_05.Image = Form_G_6.pic_05.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_06.Image = Form_G_1.pic_06.Image
+        ElseIf TileGraphics = 2 Then
+            pic_06.Image = Form_G_2.pic_06.Image
+        ElseIf TileGraphics = 3 Then
+            pic_06.Image = Form_G_3.pic_06.Image
+        ElseIf TileGraphics = 4 Then
+            pic_06.Image = Form_G_4.pic_06.Image
+        ElseIf TileGraphics = 5 Then
+            pic_06.Image = Form_G_5.pic_06.Image
+        ElseIf TileGraphics = 6 Then
+            pic_06.Image = Form_G_6.pic_06.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_07.Image = Form_G_1.pic_07.Image
+        ElseIf TileGraphics = 2 Then
+            pic_07.Image = Form_G_2.pic_07.Image
+        ElseIf TileGraphics = 3 Then
+            pic_07.Image = Form_G_3.pic_07.Image
+        ElseIf TileGraphics = 4 Then
+            pic_07.Image = Form_G_4.pic_07.Image
+        ElseIf TileGraphics = 5 Then
+            pic_07.Image = Form_G_5.pic_07.Image
+        ElseIf TileGraphics = 6 Then
+            pic_07.Image = Form_G_6.pic_07.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_08.Image = Form_G_1.pic_08.Image
+        ElseIf TileGraphics = 2 Then
+            pic_08.Image = Form_G_2.pic_08.Image
+        ElseIf TileGraphics = 3 Then
+            pic_08.Image = Form_G_3.pic_08.Image
+        ElseIf TileGraphics = 4 Then
+            pic_08.Image = Form_G_4.pic_08.Image
+        ElseIf TileGraphics = 5 Then
+            pic_08.Image = Form_G_5.pic_08.Image
+        ElseIf TileGraphics = 6 Then
+            pic_08.Image = Form_G_6.pic_08.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_09.Image = Form_G_1.pic_09.Image
+        ElseIf TileGraphics = 2 Then
+            pic_09.Image = Form_G_2.pic_09.Image
+        ElseIf TileGraphics = 3 Then
+            pic_09.Image = Form_G_3.pic_09.Image
+        ElseIf TileGraphics = 4 Then
+            pic_09.Image = Form_G_4.pic_09.Image
+        ElseIf TileGraphics = 5 Then
+            pic_09.Image = Form_G_5.pic_09.Image
+        ElseIf TileGraphics = 6 Then
+            pic_09.Image = Form_G_6.pic_09.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_10.Image = Form_G_1.pic_10.Image
+        ElseIf TileGraphics = 2 Then
+            pic_10.Image = Form_G_2.pic_10.Image
+        ElseIf TileGraphics = 3 Then
+            pic_10.Image = Form_G_3.pic_10.Image
+        ElseIf TileGraphics = 4 Then
+            pic_10.Image = Form_G_4.pic_10.Image
+        ElseIf TileGraphics = 5 Then
+            pic_10.Image = Form_G_5.pic_10.Image
+        ElseIf TileGraphics = 6 Then
+            pic_10.Image = Form_G_6.pic_10.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_11.Image = Form_G_1.pic_11.Image
+        ElseIf TileGraphics = 2 Then
+            pic_11.Image = Form_G_2.pic_11.Image
+        ElseIf TileGraphics = 3 Then
+            pic_11.Image = Form_G_3.pic_11.Image
+        ElseIf TileGraphics = 4 Then
+            pic_11.Image = Form_G_4.pic_11.Image
+        ElseIf TileGraphics = 5 Then
+            pic_11.Image = Form_G_5.pic_11.Image
+        ElseIf TileGraphics = 6 Then
+            pic_11.Image = Form_G_6.pic_11.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_12.Image = Form_G_1.pic_12.Image
+        ElseIf TileGraphics = 2 Then
+            pic_12.Image = Form_G_2.pic_12.Image
+        ElseIf TileGraphics = 3 Then
+            pic_12.Image = Form_G_3.pic_12.Image
+        ElseIf TileGraphics = 4 Then
+            pic_12.Image = Form_G_4.pic_12.Image
+        ElseIf TileGraphics = 5 Then
+            pic_12.Image = Form_G_5.pic_12.Image
+        ElseIf TileGraphics = 6 Then
+            pic_12.Image = Form_G_6.pic_12.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_13.Image = Form_G_1.pic_13.Image
+        ElseIf TileGraphics = 2 Then
+            pic_13.Image = Form_G_2.pic_13.Image
+        ElseIf TileGraphics = 3 Then
+            pic_13.Image = Form_G_3.pic_13.Image
+        ElseIf TileGraphics = 4 Then
+            pic_13.Image = Form_G_4.pic_13.Image
+        ElseIf TileGraphics = 5 Then
+            pic_13.Image = Form_G_5.pic_13.Image
+        ElseIf TileGraphics = 6 Then
+            pic_13.Image = Form_G_6.pic_13.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_14.Image = Form_G_1.pic_14.Image
+        ElseIf TileGraphics = 2 Then
+            pic_14.Image = Form_G_2.pic_14.Image
+        ElseIf TileGraphics = 3 Then
+            pic_14.Image = Form_G_3.pic_14.Image
+        ElseIf TileGraphics = 4 Then
+            pic_14.Image = Form_G_4.pic_14.Image
+        ElseIf TileGraphics = 5 Then
+            pic_14.Image = Form_G_5.pic_14.Image
+        ElseIf TileGraphics = 6 Then
+            pic_14.Image = Form_G_6.pic_14.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_15.Image = Form_G_1.pic_15.Image
+        ElseIf TileGraphics = 2 Then
+            pic_15.Image = Form_G_2.pic_15.Image
+        ElseIf TileGraphics = 3 Then
+            pic_15.Image = Form_G_3.pic_15.Image
+        ElseIf TileGraphics = 4 Then
+            pic_15.Image = Form_G_4.pic_15.Image
+        ElseIf TileGraphics = 5 Then
+            pic_15.Image = Form_G_5.pic_15.Image
+        ElseIf TileGraphics = 6 Then
+            pic_15.Image = Form_G_6.pic_15.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_16.Image = Form_G_1.pic_16.Image
+        ElseIf TileGraphics = 2 Then
+            pic_16.Image = Form_G_2.pic_16.Image
+        ElseIf TileGraphics = 3 Then
+            pic_16.Image = Form_G_3.pic_16.Image
+        ElseIf TileGraphics = 4 Then
+            pic_16.Image = Form_G_4.pic_16.Image
+        ElseIf TileGraphics = 5 Then
+            pic_16.Image = Form_G_5.pic_16.Image
+        ElseIf TileGraphics = 6 Then
+            pic_16.Image = Form_G_6.pic_16.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_17.Image = Form_G_1.pic_17.Image
+        ElseIf TileGraphics = 2 Then
+            pic_17.Image = Form_G_2.pic_17.Image
+        ElseIf TileGraphics = 3 Then
+            pic_17.Image = Form_G_3.pic_17.Image
+        ElseIf TileGraphics = 4 Then
+            pic_17.Image = Form_G_4.pic_17.Image
+        ElseIf TileGraphics = 5 Then
+            pic_17.Image = Form_G_5.pic_17.Image
+        ElseIf TileGraphics = 6 Then
+            pic_17.Image = Form_G_6.pic_17.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_18.Image = Form_G_1.pic_18.Image
+        ElseIf TileGraphics = 2 Then
+            pic_18.Image = Form_G_2.pic_18.Image
+        ElseIf TileGraphics = 3 Then
+            pic_18.Image = Form_G_3.pic_18.Image
+        ElseIf TileGraphics = 4 Then
+            pic_18.Image = Form_G_4.pic_18.Image
+        ElseIf TileGraphics = 5 Then
+            pic_18.Image = Form_G_5.pic_18.Image
+        ElseIf TileGraphics = 6 Then
+            pic_18.Image = Form_G_6.pic_18.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_19.Image = Form_G_1.pic_19.Image
+        ElseIf TileGraphics = 2 Then
+            pic_19.Image = Form_G_2.pic_19.Image
+        ElseIf TileGraphics = 3 Then
+            pic_19.Image = Form_G_3.pic_19.Image
+        ElseIf TileGraphics = 4 Then
+            pic_19.Image = Form_G_4.pic_19.Image
+        ElseIf TileGraphics = 5 Then
+            pic_19.Image = Form_G_5.pic_19.Image
+        ElseIf TileGraphics = 6 Then
+            pic_19.Image = Form_G_6.pic_19.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_20.Image = Form_G_1.pic_20.Image
+        ElseIf TileGraphics = 2 Then
+            pic_20.Image = Form_G_2.pic_20.Image
+        ElseIf TileGraphics = 3 Then
+            pic_20.Image = Form_G_3.pic_20.Image
+        ElseIf TileGraphics = 4 Then
+            pic_20.Image = Form_G_4.pic_20.Image
+        ElseIf TileGraphics = 5 Then
+            pic_20.Image = Form_G_5.pic_20.Image
+        ElseIf TileGraphics = 6 Then
+            pic_20.Image = Form_G_6.pic_20.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_21.Image = Form_G_1.pic_21.Image
+        ElseIf TileGraphics = 2 Then
+            pic_21.Image = Form_G_2.pic_21.Image
+        ElseIf TileGraphics = 3 Then
+            pic_21.Image = Form_G_3.pic_21.Image
+        ElseIf TileGraphics = 4 Then
+            pic_21.Image = Form_G_4.pic_21.Image
+        ElseIf TileGraphics = 5 Then
+            pic_21.Image = Form_G_5.pic_21.Image
+        ElseIf TileGraphics = 6 Then
+            pic_21.Image = Form_G_6.pic_21.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_22.Image = Form_G_1.pic_22.Image
+        ElseIf TileGraphics = 2 Then
+            pic_22.Image = Form_G_2.pic_22.Image
+        ElseIf TileGraphics = 3 Then
+            pic_22.Image = Form_G_3.pic_22.Image
+        ElseIf TileGraphics = 4 Then
+            pic_22.Image = Form_G_4.pic_22.Image
+        ElseIf TileGraphics = 5 Then
+            pic_22.Image = Form_G_5.pic_22.Image
+        ElseIf TileGraphics = 6 Then
+            pic_22.Image = Form_G_6.pic_22.Image
+        End If
+        If TileGraphics = 1 Then
+            pic_23.Image = Form_G_1.pic_23.Image
+        ElseIf TileGraphics = 2 Then
+            pic_23.Image = Form_G_2.pic_23.Image
+        ElseIf TileGraphics = 3 Then
+            pic_23.Image = Form_G_3.pic_23.Image
+        ElseIf TileGraphics = 4 Then
+            pic_23.Image = Form_G_4.pic_23.Image
+        ElseIf TileGraphics = 5 Then
+            pic_23.Image = Form_G_5.pic_23.Image
+        ElseIf TileGraphics = 6 Then
+            pic_23.Image = Form_G_6.pic_23.Image
+        End If
+        ' Tile 24 is the last box that gets a picture here. Any tile added to the board needs its
+        ' own block and a box with the same name on each of the six set forms.
+        If TileGraphics = 1 Then
+            pic_24.Image = Form_G_1.pic_24.Image
+        ElseIf TileGraphics = 2 Then
+            pic_24.Image = Form_G_2.pic_24.Image
+        ElseIf TileGraphics = 3 Then
+            pic_24.Image = Form_G_3.pic_24.Image
+        ElseIf TileGraphics = 4 Then
+            pic_24.Image = Form_G_4.pic_24.Image
+        ElseIf TileGraphics = 5 Then
+            pic_24.Image = Form_G_5.pic_24.Image
+        ElseIf TileGraphics = 6 Then
+            pic_24.Image = Form_G_6.pic_24.Image
+        End If
+    End Sub
+End Class
