@@ -124,9 +124,9 @@ Partial Public Class Form1
                     PlayWAVfile() ' play wave file
                 End If
 
-            Case 3  ' Played just a touch less than the previous wav file (drumroll.wav)
+            Case 3  ' Played just a touch less than the previous wav file (drum-roll.wav)
                 If Sound = booTrue Then
-                    WAV_FileName = "drumroll.wav"
+                    WAV_FileName = "drum-roll.wav"
                     PlayWAVfile() ' play wave file
                 End If
 
@@ -265,7 +265,7 @@ Partial Public Class Form1
             GamePattern = 1                     ' Playing Random game
 
             Reset_Variables()
-            Key_and_Tile_Values()               ' Key and Tile Value Rules
+            Get_Key_and_Tile_Values()           ' Key and Tile Value Rules
             Display_Keys()                      ' Displays "KEY" Tiles
             pic_KeyFrameMoment.Visible = False  ' Don't need to display Keyframeing
             pic_KeyFrameLogo.Visible = False
@@ -357,7 +357,7 @@ Partial Public Class Form1
             GamePattern = 2                     ' Standard Completion game
 
             Reset_Variables()
-            Key_and_Tile_Values()               ' Key and Tile Value Rules
+            Get_Key_and_Tile_Values()           ' Key and Tile Value Rules
             Display_Keys()                      ' Displays "KEY" Tiles
             pic_KeyFrameMoment.Visible = False  ' Don't need to display Keyframeing
             pic_KeyFrameLogo.Visible = False

@@ -343,4 +343,45 @@ Partial Public Class Form1
             pic_24.Image = Form_G_6.pic_24.Image
         End If
     End Sub
+    ''' <summary>
+    ''' Shows the key of a new game: key square N takes the key piece (pic_101 to pic_125) whose
+    ''' number matches the value of KN, from the set that TileGraphics selects.
+    ''' </summary>
+    Public Sub Display_Keys()
+        Dim Keys() As Integer = {K01, K02, K03, K04, K05, K06, K07, K08, K09, K10, K11, K12, K13, K14, K15, K16, K17, K18, K19, K20, K21, K22, K23, K24, K25}
+        For K = 1 To 25
+            CType(pic_KeyFrame.Controls("pic_K_" & Format(K, "00")), PictureBox).Image = _
+                CType(Tile_Set().Controls("pic_" & (100 + Keys(K - 1))), PictureBox).Image
+        Next K
+    End Sub
+    ''' <summary>
+    ''' Shows the board of a new game: square N takes the board piece (pic_01 to pic_25) whose number
+    ''' matches the value of TN. Value 25 is the empty square: it shows pic_Black, and BlackSquare
+    ''' records where it is for the tile handlers.
+    ''' </summary>
+    Public Sub Display_Tiles()
+        Dim Tiles() As Integer = {T01, T02, T03, T04, T05, T06, T07, T08, T09, T10, T11, T12, T13, T14, T15, T16, T17, T18, T19, T20, T21, T22, T23, T24, T25}
+        For K = 1 To 25
+            If Tiles(K - 1) = 25 Then
+                CType(pic_Frame.Controls("pic_" & Format(K, "00")), PictureBox).Image = pic_Black.Image
+                BlackSquare = K
+            Else
+                CType(pic_Frame.Controls("pic_" & Format(K, "00")), PictureBox).Image = _
+                    CType(Tile_Set().Controls("pic_" & Format(Tiles(K - 1), "00")), PictureBox).Image
+            End If
+        Next K
+    End Sub
+    ''' <summary>
+    ''' The tile set form for TileGraphics; as in the Graphics menu, a value outside 1 to 5 is set 6.
+    ''' </summary>
+    Private Function Tile_Set() As System.Windows.Forms.Form
+        Select Case TileGraphics
+            Case 1 : Return Form_G_1
+            Case 2 : Return Form_G_2
+            Case 3 : Return Form_G_3
+            Case 4 : Return Form_G_4
+            Case 5 : Return Form_G_5
+            Case Else : Return Form_G_6
+        End Select
+    End Function
 End Class

@@ -217,7 +217,7 @@ Module mod_Main
         ' cleared, so this branch runs once.
         If FirstGame = bolTrue Then
             If (RegisteredVersion = False) And (Reinstalled = False) Then
-                If File.Exists("C:\Program Files\xTempFiles\MS-SSE-001.DAT") Then
+                If File.Exists("/Program Files/xTempFiles/MS-SSE-001.DAT") Then
                     Reinstalled = True
                 End If
             End If
@@ -225,9 +225,9 @@ Module mod_Main
             If Reinstalled <> bolTrue Then
                 ' CreateDirectory does nothing if the folder already exists, so repeat runs do not
                 ' fail here.
-                Directory.CreateDirectory("C:\Program Files\xTempFiles")
+                Directory.CreateDirectory("/Program Files/xTempFiles")
                 ' OpenMode.Output replaces any existing marker file.
-                FileOpen(5, "C:\Program Files\xTempFiles\MS-SSE-001.DAT", OpenMode.Output)
+                FileOpen(5, "/Program Files/xTempFiles/MS-SSE-001.DAT", OpenMode.Output)
                 Write(5, Chr(182) & Chr(141) & Chr(141) & " " & Chr(141) & _
                     "^^   " & Chr(172) & " " & Chr(141) & " " & Chr(177) & Chr(141))
                 FileClose(5)
@@ -237,12 +237,12 @@ Module mod_Main
         Else
             ' After the first game, a missing marker only raises SecurityAlert. Start-up continues
             ' either way.
-            If Not File.Exists("C:\Program Files\xTempFiles\MS-SSE-001.DAT") Then SecurityAlert = True
+            If Not File.Exists("/Program Files/xTempFiles/MS-SSE-001.DAT") Then SecurityAlert = True
         End If
         If (RegisteredVersion = False) Then
             ' The second marker written by EndGame keeps FreeOver set for unregistered copies even
             ' if info.dat says otherwise.
-            If File.Exists("C:\Program Files\xTempFiles\MS-SSE-002.DAT") Then FreeOver = True
+            If File.Exists("/Program Files/xTempFiles/MS-SSE-002.DAT") Then FreeOver = True
         End If
         ' ShowDialog blocks until the main window closes, so Main ends only after play is over.
         MainForm.ShowDialog()
@@ -254,7 +254,7 @@ Module mod_Main
         If FreeGames = -1 Then
             FreeOver = True
             FreeGames = 0
-            FileOpen(5, "C:\Program Files\xTempFiles\MS-SSE-002.DAT", OpenMode.Output)
+            FileOpen(5, "/Program Files/xTempFiles/MS-SSE-002.DAT", OpenMode.Output)
             Write(5, Chr(141) & " " & Chr(141) & "  " & Chr(141) & "||  " & Chr(141))
             FileClose(5)
         End If
