@@ -486,7 +486,7 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 22: Mono cannot open a document, but it finds the help file beside the program
+    ' Job 22: the help file beside the program is opened (its stand-in prints its own path)
     <Fact>
     Public Sub HelpContents_OpensTheHelpFileBesideTheProgram()
         UI.Run(Sub()
@@ -494,7 +494,7 @@ Public Class GameTests
                        .UseShellExecute = False, .RedirectStandardOutput = True})
                    Dim Said As String = Child.StandardOutput.ReadToEnd()
                    Child.WaitForExit()
-                   Assert.Contains("Access denied", Said)
+                   Assert.Equal("help: " & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Help", "Quick Action Help.chm"), Said.Trim())
                End Sub)
     End Sub
 
