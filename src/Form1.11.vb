@@ -47,12 +47,16 @@ Partial Public Class Form1
             ' have elapsed. This handles only one crossing of midnight.
             If TimeStarted > TimeNow Then TimeNow = TimeNow + 86400
             ElapsedTime = Int(TimeNow - TimeStarted)
+            ' A late tick can miss a minute's first second. The first tick past a minute that
+            ' MinutesPlayed has not recorded then stands for that minute mark (the 1-minute mark
+            ' records nothing, so this starts at 2 minutes). For example, 601 after 599 is 600.
+            If ElapsedTime >= 120 And MinutesPlayed < ElapsedTime \ 60 Then ElapsedTime = ElapsedTime - ElapsedTime Mod 60
         End If
 
         ' Each minute has three cases. The exact minute mark prints "MM:00" and records the
         ' minute, seconds 1 to 9 get a leading zero, and seconds 10 to 59 print as they are. For
         ' example, 605 shows "10:05" and 615 shows "10:15". MinutesPlayed and the level stops
-        ' change only on a tick that sees the exact minute-mark second.
+        ' change only on a tick that sees the minute-mark second, or stands for it (above).
         Select Case ElapsedTime
 
             ' This case also catches negative values, which would print with a minus sign.

@@ -231,7 +231,7 @@ Partial Public Class Form1
 		
 		If GameInProgress = IsTrue Then
 			Dim lngResponse As Short
-			lngResponse = MsgBox("If you are not able to solve this puzzle, you  " & NL & "must surrender this game to start another.  " & NL & "" & NL & "Would you like to surrender? ", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton3 + MsgBoxStyle.Exclamation, "Option to Surrender")
+			lngResponse = MsgBox("If you are not able to solve this puzzle, you  " & NL & "must surrender this game to start another.  " & NL & "" & NL & "Would you like to surrender? ", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Exclamation, "Option to Surrender")
 			' Any answer other than Yes leaves the game and its clock running.
 			If lngResponse = vbYes Then
 				' The clock is stopped before the labels are reset so the time display stays at
@@ -356,7 +356,7 @@ Partial Public Class Form1
 		
 		If GameInProgress = IsTrue Then
 			Dim lngResponse As Short
-			lngResponse = MsgBox("If you are not able to solve this puzzle, you  " & NL & "must surrender this game to start another.  " & NL & "" & NL & "Would you like to surrender? ", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton3 + MsgBoxStyle.Exclamation, "Option to Surrender")
+			lngResponse = MsgBox("If you are not able to solve this puzzle, you  " & NL & "must surrender this game to start another.  " & NL & "" & NL & "Would you like to surrender? ", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Exclamation, "Option to Surrender")
 			If lngResponse = vbYes Then
 				Timer_Display.Enabled = False
 				lbl_TimeDisplay.Text = "00:00"

@@ -14,7 +14,7 @@ Partial Public Class Form1
         Title = "Game Alert"
         ' NL & "" & NL puts a blank line between the warning and the question.
         Message = "All of the Top 10 Scores will be permanently deleted. " & NL & "" & NL & "Do you want to delete these scores now? "
-        Style = MsgBoxStyle.DefaultButton3 + MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo
+        Style = MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo
         Response = MsgBox(Message, Style, Title)
 
         ' Any answer other than Yes leaves the scores as they are.

@@ -247,7 +247,6 @@ Partial Class frm_GameGraphics
         Me.Controls.Add(Me.rad_02)
         Me.Controls.Add(Me.lbl_01)
         Me.Controls.Add(Me.rad_01)
-        Me.Controls.Add(Me.grp_Select)
         Me.Controls.Add(Me.rad_05)
         Me.Controls.Add(Me.rad_04)
         Me.Controls.Add(Me.rad_06)
@@ -256,6 +255,7 @@ Partial Class frm_GameGraphics
         Me.Controls.Add(Me.lbl_03)
         Me.Controls.Add(Me.lbl_04)
         Me.Controls.Add(Me.lbl_06)
+        Me.Controls.Add(Me.grp_Select)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False

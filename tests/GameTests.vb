@@ -11,6 +11,9 @@ Public Class GameTests
         Return Text.Split(" "c).Select(Function(N) CInt(N)).ToArray()
     End Function
 
+    ''' <summary>Enter in a message box: it presses the button that has the focus.</summary>
+    Private Shared ReadOnly PressEnter As Action(Of Form) = Sub(F As Form) CType(F.ActiveControl, Button).PerformClick()
+
     Private Shared Function Places() As String()
         Dim Fields() As String = File.ReadAllText(Path.Combine(Dir, "Data", "topscore.dat")).Replace("""", "").Split(","c)
         Return Enumerable.Range(0, 10).Select(Function(P) Fields(2 * P) & " " & Fields(2 * P + 1)).ToArray()
@@ -223,24 +226,32 @@ Public Class GameTests
     Public Sub Clock_ShowsMinutesAndSecondsCountsMinutesAndStopsAtTheLevelLimit()
         UI.Run(Sub()
                    NewGame(MainForm.mnu_Play_NewGame_Standard)
-                   For Each Row In {"545 09:05 0", "600 10:00 10", "1740 29:00 29"}
+                   ' seconds, minutes recorded before the tick, time shown, minutes after; 601 is a late
+                   ' tick that missed the 600 second
+                   For Each Row In {"545 9 09:05 9", "600 9 10:00 10", "601 9 10:00 10", "1740 28 29:00 29"}
                        Dim Parts() As String = Row.Split(" "c)
                        Do While Now.Millisecond > 800
                            Threading.Thread.Sleep(50)
                        Loop
                        NumTime = 1
-                       MinutesPlayed = 0
+                       MinutesPlayed = CInt(Parts(1))
                        TimeStarted = Int(Now.TimeOfDay.TotalSeconds) - CInt(Parts(0))
                        Tick(MainForm.Timer_Display)
-                       Assert.Equal(Parts(1), MainForm.lbl_TimeDisplay.Text)
-                       Assert.Equal(CInt(Parts(2)), MinutesPlayed)
+                       Assert.Equal(Parts(2), MainForm.lbl_TimeDisplay.Text)
+                       Assert.Equal(CInt(Parts(3)), MinutesPlayed)
                    Next
-                   Level = 3
-                   TimeStarted = Int(Now.TimeOfDay.TotalSeconds) - 600
-                   Answer("OK")
-                   Tick(MainForm.Timer_Display)
-                   Assert.Contains("10 Minute Timer", Seen(0))
-                   Assert.False(MainForm.Timer_Display.Enabled)
+                   ' the Level 3 stop at 10 minutes and every level's at 30, from a late tick
+                   For Each Row In {"3 601 9 10", "1 1801 29 30"}
+                       Dim V() As Integer = Numbers(Row)
+                       Level = V(0) : MinutesPlayed = V(2)
+                       TimeStarted = Int(Now.TimeOfDay.TotalSeconds) - V(1)
+                       MainForm.Timer_Display.Enabled = True
+                       Answer("OK")
+                       Tick(MainForm.Timer_Display)
+                       Assert.Contains(V(3) & " Minute Timer", Seen.Last())
+                       Assert.Equal(V(3) & ":00", MainForm.lbl_TimeDisplay.Text)
+                       Assert.False(MainForm.Timer_Display.Enabled)
+                   Next
                End Sub)
     End Sub
 
@@ -255,6 +266,11 @@ Public Class GameTests
                    Answer("No")
                    MainForm.mnu_Play_Surrender.PerformClick()
                    Assert.True(GameInProgress)
+                   For Each Item In {MainForm.mnu_Play_Surrender, MainForm.cMNU_Surrender}
+                       Answer(PressEnter)
+                       Item.PerformClick()
+                       Assert.True(GameInProgress)
+                   Next
                    Answer("Yes")
                    MainForm.cMNU_Surrender.PerformClick()
                    Assert.False(GameInProgress Or MainForm.Timer_Display.Enabled)
@@ -314,11 +330,18 @@ Public Class GameTests
         UI.Run(Sub()
                    Answer("OK")
                    MainForm.mnu_Options_Graphics_2.PerformClick()
+                   Dim Hidden As New List(Of String)
                    Answer(Sub(F As Form)
+                              ' each choice lies on top where it stands, so it shows and takes the click
+                              For N = 1 To 6
+                                  Dim Choice As Control = F.Controls("rad_0" & N)
+                                  If F.GetChildAtPoint(New Point(Choice.Left + Choice.Width \ 2, Choice.Bottom - 5)) IsNot Choice Then Hidden.Add(Choice.Name)
+                              Next
                               CType(F.Controls("rad_05"), RadioButton).Checked = True
                               Press(F, "OK")
                           End Sub, "OK")
                    MainForm.mnu_Options_Graphics_Examples.PerformClick()
+                   Assert.Empty(Hidden)
                    Assert.Equal(5, TileGraphics)
                    NewGame(MainForm.mnu_Play_NewGame_Standard)
                    Answer("OK")
@@ -428,9 +451,11 @@ Public Class GameTests
         UI.Run(Sub()
                    Dim Scores As String = Path.Combine(Dir, "Data", "topscore.dat")
                    File.WriteAllText(Scores, "12,""Ann""," & String.Concat(Enumerable.Repeat("0,"""",", 9)))
-                   Answer("No")
-                   MainForm.mnu_Scores_Reset.PerformClick()
-                   Assert.Equal("12 Ann", Places()(0))
+                   For Each Reply As Object In {"No", PressEnter}
+                       Answer(Reply)
+                       MainForm.mnu_Scores_Reset.PerformClick()
+                       Assert.Equal("12 Ann", Places()(0))
+                   Next
                    Answer("Yes")
                    MainForm.mnu_Scores_Reset.PerformClick()
                    Assert.Equal(String.Concat(Enumerable.Repeat("0,"""",", 10)), File.ReadAllText(Scores))
