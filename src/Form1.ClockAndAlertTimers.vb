@@ -318,10 +318,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Timer_ChangeLogo_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_ChangeLogo.Tick
-        Dim SoundOn As Boolean = True
         Timer_ChangeLogo.Enabled = False
-        ' Sound is compared with True. The sound plays only when Sound equals True.
-        If Sound = SoundOn Then
+        If Sound Then
 
             ' PlayWAVfile takes no argument, so the file name must be assigned to WAV_FileName
             ' before the call.
@@ -331,10 +329,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Timer_ChangeFrames_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_ChangeFrames.Tick
-        Dim SoundOn As Boolean = True
         ' This is one-shot like the other handlers, so the switch sound plays once per enable.
         Timer_ChangeFrames.Enabled = False
-        If Sound = SoundOn Then
+        If Sound Then
 
             ' WAV_FileName is set before PlayWAVfile runs because the call takes no file name of
             ' its own.

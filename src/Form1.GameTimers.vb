@@ -97,7 +97,6 @@ Partial Public Class Form1
         '* all of the tiles have been put in their correct position.
         '*
         '=============================================================
-        Dim booTrue As Boolean = True
 
         'This displays the value of "TotalBonus" and the total "Score"
 
@@ -118,20 +117,20 @@ Partial Public Class Form1
             Case 2 ' Played just a touch less than the previous wav file (clap.wav)
                 ' Sound is compared with a local True; a False setting skips the wav file but not
                 ' the rest of the tick.
-                If Sound = booTrue Then
+                If Sound Then
                     ' WAV_FileName is assigned before PlayWAVfile, which takes no argument.
                     WAV_FileName = "clap.wav"
                     PlayWAVfile() ' play wave file
                 End If
 
             Case 3  ' Played just a touch less than the previous wav file (drum-roll.wav)
-                If Sound = booTrue Then
+                If Sound Then
                     WAV_FileName = "drum-roll.wav"
                     PlayWAVfile() ' play wave file
                 End If
 
             Case 4  ' Played just a touch less than the previous wav file (fanfare.wav)
-                If Sound = booTrue Then
+                If Sound Then
                     WAV_FileName = "fanfare.wav"
                     PlayWAVfile() ' play wave file
                 End If
@@ -152,17 +151,16 @@ Partial Public Class Form1
         '* when moving tile sounds are to begin and end.
         '*
         '=============================================================
-        Dim booTrue As Boolean = True
 
         ' TileSound 2 and 3 pick one of two move sounds; any other value stays silent.
         Select Case TileSound
             Case 2
-                If Sound = booTrue Then ' User wants sounds
+                If Sound Then ' User wants sounds
                     WAV_FileName = "move-tile-1.wav"
                     PlayWAVfile() ' Play the wave file
                 End If
             Case 3
-                If Sound = booTrue Then ' User wants sounds
+                If Sound Then ' User wants sounds
                     WAV_FileName = "move-tile-2.wav"
                     PlayWAVfile() ' Play the wave file
                 End If
@@ -185,7 +183,6 @@ Partial Public Class Form1
         Dim strTitle As String
         Dim intReturn As MsgBoxResult
         Dim intStyle As MsgBoxStyle
-        Dim booTrue As Boolean = True
 
         ' The timer is stopped first because a message box keeps handling timer events while it is
         ' open; a running timer could start this tick again behind it.
@@ -285,7 +282,6 @@ Partial Public Class Form1
         Dim strTitle As String
         Dim intReturn As MsgBoxResult
         Dim intStyle As MsgBoxStyle
-        Dim booTrue As Boolean = True
 
         ' Stopped first for the same reason as the random game: message boxes below would let this
         ' tick run again.
@@ -377,7 +373,6 @@ Partial Public Class Form1
         '* that it can be displayed on the Game Screen.
         '*
         '=============================================================
-        Dim booTrue As Boolean = True
 
         ' Stopped first so the name prompt is asked only once, even while the input box is open.
         Timer_GameName.Enabled = False ' Stop the timer
@@ -406,7 +401,7 @@ Partial Public Class Form1
             ' The player is asked again until the trimmed name is 15 characters or fewer; Cancel
             ' in this loop gives length 0 and leaves it.
             Refresh_Screen() ' Get the screen out of the way for the upcoming InputBox
-            If Sound = booTrue Then
+            If Sound Then
                 WAV_FileName = "oh-oh.wav"
                 PlayWAVfile() ' play wave file
             End If
@@ -436,7 +431,7 @@ Partial Public Class Form1
 
             '* According to site preference play the corresponding wav file
 
-            If Sound = booTrue Then   ' Wants sounds
+            If Sound Then   ' Wants sounds
                 WAV_FileName = "ok.wav"
                 PlayWAVfile() ' play wave file
             End If

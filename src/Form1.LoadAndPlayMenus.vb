@@ -152,10 +152,6 @@ Partial Public Class Form1
 	''' to the other.
 	''' </summary>
 	Private Sub cMNU_RandomPuzzle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cMNU_RandomPuzzle.Click
-		Dim IsTrue As Boolean 			'Declare variable to identify a True condition
-		'---Assign values to necessary variables upon loading the form---
-		IsTrue = True
-		
 		'---Exit if a void screen is displayed---
 		If Reinstalled = True Or SecurityAlert = True Then
 			Exit Sub
@@ -163,13 +159,13 @@ Partial Public Class Form1
 		
 		' A running game is never replaced here. The player must surrender first, which clears
 		' GameInProgress.
-		If GameInProgress = IsTrue Then
+		If GameInProgress Then
 			MsgBox("If you would like to begin another game at this  " & NL & "time... you will need to select Surrender from  " & NL & "the Play Menu or utilize your F4 key.  ", MsgBoxStyle.Information, "Game in Progress")
 			Refresh_Screen()
 		Else
 			' FirstPuzzle makes this reset happen once. It zeroes the stat labels and swaps the
 			' logo for the moment image before the first puzzle starts.
-			If FirstPuzzle = IsTrue Then
+			If FirstPuzzle Then
 				lbl_TimeDisplay.Text = "00:00"
 				lbl_Moves.Text = "0"
 				lbl_Bonus.Text = "0"
@@ -178,7 +174,7 @@ Partial Public Class Form1
 				pic_KeyFrameMoment.Visible = True
 				FirstPuzzle = False
 				' The logo-change timer runs only when sound is on.
-				If Sound = IsTrue Then Timer_ChangeLogo.Enabled = True
+				If Sound Then Timer_ChangeLogo.Enabled = True
 			End If
 			Refresh_Screen()
 			' The puzzle start is handed to the timer's Tick handler, so this handler returns
@@ -193,20 +189,16 @@ Partial Public Class Form1
 	''' to the other.
 	''' </summary>
 	Private Sub cMNU_StanardPuzzle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cMNU_StanardPuzzle.Click
-		Dim IsTrue As Boolean 			'Declare variable to identify a True condition
-		'---Assign values to necessary variables upon loading the form---
-		IsTrue = True
-		
 		'---Exit if a void screen is displayed---
 		If Reinstalled = True Or SecurityAlert = True Then
 			Exit Sub
 		End If
 		
-		If GameInProgress = IsTrue Then
+		If GameInProgress Then
 			MsgBox("If you would like to begin another game at this  " & NL & "time... you will need to select Surrender from  " & NL & "the Play Menu or utilize your F4 key.  ", MsgBoxStyle.Information, "Game in Progress")
 			Refresh_Screen()
 		Else
-			If FirstPuzzle = IsTrue Then
+			If FirstPuzzle Then
 				lbl_TimeDisplay.Text = "00:00"
 				lbl_Moves.Text = "0"
 				lbl_Bonus.Text = "0"
@@ -214,7 +206,7 @@ Partial Public Class Form1
 				pic_KeyFrameLogo.Visible = False
 				pic_KeyFrameMoment.Visible = True
 				FirstPuzzle = False
-				If Sound = IsTrue Then Timer_ChangeLogo.Enabled = True
+				If Sound Then Timer_ChangeLogo.Enabled = True
 			End If
 			Refresh_Screen()
 			Timer_Standard.Enabled = True
@@ -225,11 +217,7 @@ Partial Public Class Form1
 	''' This handler is mirrored by mnu_Play_Surrender_Click, so keep the two in step.
 	''' </summary>
 	Private Sub cMNU_Surrender_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cMNU_Surrender.Click
-		Dim IsTrue As Boolean 			'Declare variable to identify a True condition
-		'---Assign values to necessary variables upon loading the form---
-		IsTrue = True
-		
-		If GameInProgress = IsTrue Then
+		If GameInProgress Then
 			Dim lngResponse As Short
 			lngResponse = MsgBox("If you are not able to solve this puzzle, you  " & NL & "must surrender this game to start another.  " & NL & "" & NL & "Would you like to surrender? ", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Exclamation, "Option to Surrender")
 			' Any answer other than Yes leaves the game and its clock running.
@@ -245,7 +233,7 @@ Partial Public Class Form1
 				' Clearing GameInProgress is what lets the new-game handlers start another puzzle.
 				Surrender = True
 				GameInProgress = False
-				If Sound = IsTrue Then
+				If Sound Then
 					WAV_FileName = "ok.wav"
 					PlayWAVfile()
 				End If
@@ -291,20 +279,16 @@ Partial Public Class Form1
 	End Sub
 	
 	Private Sub mnu_Play_NewGame_Random_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Play_NewGame_Random.Click
-		Dim IsTrue As Boolean 			'Declare variable to identify a True condition
-		'---Assign values to necessary variables upon loading the form---
-		IsTrue = True
-		
 		'---Exit if a void screen is displayed---
 		If Reinstalled = True Or SecurityAlert = True Then
 			Exit Sub
 		End If
 		
-		If GameInProgress = IsTrue Then
+		If GameInProgress Then
 			MsgBox("If you would like to begin another game at this  " & NL & "time... you will need to select Surrender from  " & NL & "the Play Menu or utilize your F4 key.  ", MsgBoxStyle.Information, "Game in Progress")
 			Refresh_Screen()
 		Else
-			If FirstPuzzle = IsTrue Then
+			If FirstPuzzle Then
 				lbl_TimeDisplay.Text = "00:00"
 				lbl_Moves.Text = "0"
 				lbl_Bonus.Text = "0"
@@ -312,7 +296,7 @@ Partial Public Class Form1
 				pic_KeyFrameLogo.Visible = False
 				pic_KeyFrameMoment.Visible = True
 				FirstPuzzle = False
-				If Sound = IsTrue Then Timer_ChangeLogo.Enabled = True
+				If Sound Then Timer_ChangeLogo.Enabled = True
 			End If
 			Refresh_Screen()
 			Timer_Random.Enabled = True
@@ -321,20 +305,16 @@ Partial Public Class Form1
 	End Sub
 	
 	Private Sub mnu_Play_NewGame_Standard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Play_NewGame_Standard.Click
-		Dim IsTrue As Boolean 			'Declare variable to identify a True condition
-		'---Assign values to necessary variables upon loading the form---
-		IsTrue = True
-		
 		'---Exit if a void screen is displayed---
 		If Reinstalled = True Or SecurityAlert = True Then
 			Exit Sub
 		End If
 		
-		If GameInProgress = IsTrue Then
+		If GameInProgress Then
 			MsgBox("If you would like to begin another game at this  " & NL & "time... you will need to select Surrender from  " & NL & "the Play Menu or utilize your F4 key.  ", MsgBoxStyle.Information, "Game in Progress")
 			Refresh_Screen()
 		Else
-			If FirstPuzzle = IsTrue Then
+			If FirstPuzzle Then
 				lbl_TimeDisplay.Text = "00:00"
 				lbl_Moves.Text = "0"
 				lbl_Bonus.Text = "0"
@@ -342,7 +322,7 @@ Partial Public Class Form1
 				pic_KeyFrameLogo.Visible = False
 				pic_KeyFrameMoment.Visible = True
 				FirstPuzzle = False
-				If Sound = IsTrue Then Timer_ChangeLogo.Enabled = True
+				If Sound Then Timer_ChangeLogo.Enabled = True
 			End If
 			Refresh_Screen()
 			Timer_Standard.Enabled = True
@@ -350,11 +330,7 @@ Partial Public Class Form1
 	End Sub
 	
 	Private Sub mnu_Play_Surrender_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Play_Surrender.Click
-		Dim IsTrue As Boolean 			'Declare variable to identify a True condition
-		'---Assign values to necessary variables upon loading the form---
-		IsTrue = True
-		
-		If GameInProgress = IsTrue Then
+		If GameInProgress Then
 			Dim lngResponse As Short
 			lngResponse = MsgBox("If you are not able to solve this puzzle, you  " & NL & "must surrender this game to start another.  " & NL & "" & NL & "Would you like to surrender? ", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Exclamation, "Option to Surrender")
 			If lngResponse = vbYes Then
@@ -366,7 +342,7 @@ Partial Public Class Form1
 				Refresh_Screen()
 				Surrender = True
 				GameInProgress = False
-				If Sound = IsTrue Then
+				If Sound Then
 					WAV_FileName = "ok.wav"
 					PlayWAVfile()
 				End If
@@ -426,13 +402,8 @@ Partial Public Class Form1
 	End Sub
 	
 	Private Sub mnu_Options_Select(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnu_Options.Select
-		Dim IsTrue As Boolean 		'Declare variable to identify a True condition
-		
-		'---Assign values to necessary variables upon loading the form---
-		IsTrue = True
-		
 		'---Reflect current option settings for the Sound option---
-		If Sound = IsTrue Then
+		If Sound Then
 			mnu_Options_ToggleSound.Text = "Turn Sound Off"
 		Else
 			mnu_Options_ToggleSound.Text = "Turn Sound On"

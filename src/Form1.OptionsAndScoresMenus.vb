@@ -120,7 +120,6 @@ Partial Public Class Form1
         '         GRAPHICS FORMATS TO BE SELECTED BY CLICKING THE MOUSE
         '*****************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
         ' Z holds the format in use before the dialog opens. The dialog may change TileGraphics,
         ' and comparing against Z afterwards is the only thing that decides whether any notice
         ' appears. Z is a shared field, so it must keep this value until the comparisons below
@@ -134,7 +133,7 @@ Partial Public Class Form1
         GraphicsForm.ShowDialog()
 
         'DISPLAY IMPORTANT GRAPHICS MESSAGE IF A CHANGE HAS JUST BEEN SELECTED:
-        If GameInProgress = Important_Notice_Needed And Z <> TileGraphics Then
+        If GameInProgress And Z <> TileGraphics Then
             Msg_Graphics_Notice()           'SEE MODULE MOD_BASIC_ROUTINES.VB
             Refresh_Screen()
             'START A NEW GAME:
@@ -159,17 +158,13 @@ Partial Public Class Form1
         '         AFTER THE GRAPHICS CHANGE TAKES PLACE, THE DISPLAY WILL BE CHANGED.
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
         ' TileGraphics is set before the notice, so anything the notice reads already sees the new
         ' format. Unlike the examples dialog, no before-and-after check is made here. The Select
         ' handler disabling the current item is what keeps this from running for an unchanged
         ' format.
         TileGraphics = 1            'SELECTED GRAPHICS FORMAT 
-        ' Important_Notice_Needed is always True, so this test is the same as asking whether
-        ' GameInProgress is True.
-        If GameInProgress = Important_Notice_Needed Then
+        If GameInProgress Then
             Msg_Graphics_Notice()           'SEE MODULE MOD_BASIC_ROUTINES.VB
             Refresh_Screen()
         ElseIf Games_Played = 0 Then
@@ -196,11 +191,9 @@ Partial Public Class Form1
         '         AFTER THE GRAPHICS CHANGE TAKES PLACE, THE DISPLAY WILL BE CHANGED.
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
         TileGraphics = 2            'SELECTED GRAPHICS FORMAT 
-        If GameInProgress = Important_Notice_Needed Then
+        If GameInProgress Then
             Msg_Graphics_Notice()           'SEE MODULE MOD_BASIC_ROUTINES.VB
             Refresh_Screen()
         ElseIf Games_Played = 0 Then
@@ -223,11 +216,9 @@ Partial Public Class Form1
         '         AFTER THE GRAPHICS CHANGE TAKES PLACE, THE DISPLAY WILL BE CHANGED.
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
         TileGraphics = 3            'SELECTED GRAPHICS FORMAT 
-        If GameInProgress = Important_Notice_Needed Then
+        If GameInProgress Then
             Msg_Graphics_Notice()           'SEE MODULE MOD_BASIC_ROUTINES.VB
             Refresh_Screen()
         ElseIf Games_Played = 0 Then
@@ -250,11 +241,9 @@ Partial Public Class Form1
         '         AFTER THE GRAPHICS CHANGE TAKES PLACE, THE DISPLAY WILL BE CHANGED.
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
         TileGraphics = 4            'SELECTED GRAPHICS FORMAT 
-        If GameInProgress = Important_Notice_Needed Then
+        If GameInProgress Then
             Msg_Graphics_Notice()           'SEE MODULE MOD_BASIC_ROUTINES.VB
             Refresh_Screen()
         ElseIf Games_Played = 0 Then
@@ -277,11 +266,9 @@ Partial Public Class Form1
         '         AFTER THE GRAPHICS CHANGE TAKES PLACE, THE DISPLAY WILL BE CHANGED.
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
         TileGraphics = 5            'SELECTED GRAPHICS FORMAT 
-        If GameInProgress = Important_Notice_Needed Then
+        If GameInProgress Then
             Msg_Graphics_Notice()           'SEE MODULE MOD_BASIC_ROUTINES.VB
             Refresh_Screen()
         ElseIf Games_Played = 0 Then
@@ -304,11 +291,9 @@ Partial Public Class Form1
         '         AFTER THE GRAPHICS CHANGE TAKES PLACE, THE DISPLAY WILL BE CHANGED.
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
         TileGraphics = 6            'SELECTED GRAPHICS FORMAT 
-        If GameInProgress = Important_Notice_Needed Then
+        If GameInProgress Then
             Msg_Graphics_Notice()           'SEE MODULE MOD_BASIC_ROUTINES.VB
             Refresh_Screen()
         ElseIf Games_Played = 0 Then
@@ -349,8 +334,6 @@ Partial Public Class Form1
         '         FINAL LEVEL PICTURE BOXES
         '***************************************************************************************
 
-        Dim Its_True As Boolean = True
-
         FrameColor = 1
         ' Each assignment shares the Image object held by the FrameForm picture box rather than
         ' making a copy, because Image is a reference type. Disposing that image in FrameForm
@@ -369,7 +352,7 @@ Partial Public Class Form1
         pic_Frame.Image = FrameForm.pic_BlueTileFrame.Image
         ' The frame-change timer is started only while Sound is True. With sound off, the new
         ' images are shown and the timer is left as it was. Neither frame handler stops the timer.
-        If Sound = Its_True Then
+        If Sound Then
             Timer_ChangeFrames.Enabled = True
         End If
 
@@ -381,8 +364,6 @@ Partial Public Class Form1
         'PURPOSE: TO SELECT GRAY AS THE COLOR FOR THE FRAME AROUND THE GAME, FIRST LEVEL AND
         '         FINAL LEVEL PICTURE BOXES
         '***************************************************************************************
-
-        Dim Its_True As Boolean = True
 
         FrameColor = 2
         pic_GamePanel.Image = FrameForm.pic_GrayGameStats.Image
@@ -396,7 +377,7 @@ Partial Public Class Form1
         pic_KeyFrameLogo.Image = FrameForm.pic_GrayKeyLogo.Image
         pic_KeyFrameMoment.Image = FrameForm.pic_GrayKeyMoment.Image
         pic_Frame.Image = FrameForm.pic_GrayTileFrame.Image
-        If Sound = Its_True Then
+        If Sound Then
             Timer_ChangeFrames.Enabled = True
         End If
 
@@ -413,15 +394,13 @@ Partial Public Class Form1
         '         TO BE SELECTED BY CLICKING THE MOUSE.
         '**************************************************************************************************
 
-        Dim Direct_To_Do_That As Boolean = True
-
         Refresh_Screen()
         BackgroundColorForm.ShowDialog()
         ' UseColor is read after the modal dialog closes, so it reflects the choice made there.
         ' Choosing a colour clears the texture image and sets Background to 0, meaning no texture.
         ' This is what lets the default-background item apply texture 1 again later. A
         ' BackgroundColor outside 1 to 12 leaves BackColor unchanged.
-        If UseColor = Direct_To_Do_That Then
+        If UseColor Then
             Me.BackgroundImage = Nothing
             Background = 0
             Select Case (BackgroundColor)
@@ -474,11 +453,9 @@ Partial Public Class Form1
         '         TO BE SELECTED BY CLICKING THE MOUSE.
         '***************************************************************************************************
 
-        Dim Direct_To_Do_That As Boolean = True
-
         Refresh_Screen()
         BackgroundForm.ShowDialog()
-        If UseTexture = Direct_To_Do_That Then
+        If UseTexture Then
             ' For a Color, Nothing is Color.Empty, which returns the form to its default back
             ' colour. BackgroundColor = 0 records that no colour is chosen. A Background outside 1
             ' to 12 leaves the previous image in place, because BackgroundImage is not cleared
@@ -592,12 +569,10 @@ Partial Public Class Form1
         'PURPOSE: TO ALLOW THE USER A CHANCE TO HEAR THE SOUND FOR WHEN THE NEW HIGH SCORE IS ACHIEVED
         '************************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
         ' Previewing leaves Top10Sound unchanged. Nothing plays while Sound is False, even though
         ' the menu item stays clickable.
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             ' WAV_FileName is a shared field read by PlayWAVfile, so it is set immediately before
             ' the call. Any later sound request replaces it.
             WAV_FileName = "top-10.wav"
@@ -666,10 +641,8 @@ Partial Public Class Form1
         '         AS THE SOUND EFFECT FOR WHEN A TILE IS MOVED DURING SWAPPING
         '*********************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             ' move-tile-1.wav is the soft sample that goes with TileSound = 2. The loud test plays
             ' move-tile-2.wav, which goes with 3.
             WAV_FileName = "move-tile-1.wav"
@@ -696,10 +669,8 @@ Partial Public Class Form1
         '         AS THE SOUND EFFECT FOR WHEN A TILE IS MOVED DURING SWAPPING
         '********************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             WAV_FileName = "move-tile-2.wav"
             PlayWAVfile()
         End If
@@ -781,10 +752,8 @@ Partial Public Class Form1
         '         IT AS THE SOUND WHEN THE GAME HAS BEEN WON (SOLVED)
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             ' clap.wav goes with WinSound 2, drum-roll.wav with 3 and fanfare.wav with 4.
             ' Previewing never changes WinSound.
             WAV_FileName = "clap.wav"
@@ -811,10 +780,8 @@ Partial Public Class Form1
         '         IT AS THE SOUND WHEN THE GAME HAS BEEN WON (SOLVED)
         '***************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             WAV_FileName = "drum-roll.wav"
             PlayWAVfile()
         End If
@@ -839,10 +806,8 @@ Partial Public Class Form1
         '         AS THE SOUND WHEN THE GAME HAS BEEN WON (SOLVED)
         '****************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             WAV_FileName = "fanfare.wav"
             PlayWAVfile()
         End If
@@ -910,10 +875,8 @@ Partial Public Class Form1
         '         IT AS THE SOUND WHEN THE MAIN FORM HAS BEEN BEING CLOSED
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             ' harp.wav goes with ExitSound 2 and thank-you.wav with 3. Previewing does not change
             ' the selection.
             WAV_FileName = "harp.wav"
@@ -940,10 +903,8 @@ Partial Public Class Form1
         '         IT AS THE SOUND WHEN THE MAIN FORM HAS BEEN BEING CLOSED
         '*************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             WAV_FileName = "thank-you.wav"
             PlayWAVfile()
         End If
@@ -963,11 +924,9 @@ Partial Public Class Form1
         '         IS ACHIEVED IN DEFAULT VB TERMINOLOGY BY THE CODED TERM SOUND = TRUE.
         '*****************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         ' Turning sound off is silent. Turning it on sets Sound before ok.wav plays, giving the
         ' player an audible confirmation of the new state.
-        If Sound = Important_Notice_Needed Then
+        If Sound Then
             Sound = False
         Else
             Sound = True
@@ -989,8 +948,6 @@ Partial Public Class Form1
         '                                    E.G. PROBLEM_01, PROBLEM_02, PROBLEM_03, PROBLEM_04,   etc
         '*******************************************************************************************
 
-        Dim Important_Notice_Needed As Boolean = True
-
         Refresh_Screen()
         strTemp = PlayersName
         ' InputBox returns an empty string both when the player cancels and when OK is clicked
@@ -1010,7 +967,7 @@ Partial Public Class Form1
         Do
             If I <= 15 Then Exit Do
             Refresh_Screen()
-            If Sound = Important_Notice_Needed Then
+            If Sound Then
                 WAV_FileName = "oh-oh.wav"
                 PlayWAVfile()
             End If
@@ -1050,7 +1007,7 @@ Partial Public Class Form1
                 ' that plays ok.wav.
                 lbl_PlayersName.Text = PlayersName
                 Refresh_Screen()
-                If Sound = Important_Notice_Needed Then
+                If Sound Then
                     WAV_FileName = "ok.wav"
                     PlayWAVfile()
                 End If

@@ -300,8 +300,7 @@ Module mod_Main
     '
     Public Sub PlayWAVfile()
         ' When Sound is off, nothing plays and WAV_FileName is left as it was.
-        Dim bolTrue As Boolean = True
-        If Sound = bolTrue Then
+        If Sound Then
             ' The bare file name is replaced by the full path. Callers must set WAV_FileName just
             ' before each call, or the folder is added twice.
             WAV_FileName = strPath & "/WAV/" & WAV_FileName
