@@ -50,18 +50,17 @@ Public Class frm_GameGraphics
     ''' If none is checked, TileGraphics keeps its previous value.
     ''' </summary>
     Private Sub MakeSelection()
-        Const myTrue As Boolean = True
-        If rad_01.Checked = myTrue Then
+        If rad_01.Checked Then
             TileGraphics = 1
-        ElseIf rad_02.Checked = myTrue Then
+        ElseIf rad_02.Checked Then
             TileGraphics = 2
-        ElseIf rad_03.Checked = myTrue Then
+        ElseIf rad_03.Checked Then
             TileGraphics = 3
-        ElseIf rad_04.Checked = myTrue Then
+        ElseIf rad_04.Checked Then
             TileGraphics = 4
-        ElseIf rad_05.Checked = myTrue Then
+        ElseIf rad_05.Checked Then
             TileGraphics = 5
-        ElseIf rad_06.Checked = myTrue Then
+        ElseIf rad_06.Checked Then
             TileGraphics = 6
         End If
 
