@@ -98,7 +98,7 @@ Partial Public Class Form1
         Me.mnu_Help_Line = New System.Windows.Forms.MenuItem()
         Me.mnu_Help_About = New System.Windows.Forms.MenuItem()
         Me.cMNU_RandomPuzzle = New System.Windows.Forms.MenuItem()
-        Me.cMNU_StanardPuzzle = New System.Windows.Forms.MenuItem()
+        Me.cMNU_StandardPuzzle = New System.Windows.Forms.MenuItem()
         Me.MenuItem3 = New System.Windows.Forms.MenuItem()
         Me.cMNU_Surrender = New System.Windows.Forms.MenuItem()
         Me.MenuItem15 = New System.Windows.Forms.MenuItem()
@@ -632,17 +632,17 @@ Partial Public Class Form1
         '
         'ContextMenu1
         '
-        Me.ContextMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.cMNU_RandomPuzzle, Me.cMNU_StanardPuzzle, Me.MenuItem3, Me.cMNU_Surrender, Me.MenuItem15, Me.cMNU_GameSupport, Me.cMNU_RegisterInfo})
+        Me.ContextMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.cMNU_RandomPuzzle, Me.cMNU_StandardPuzzle, Me.MenuItem3, Me.cMNU_Surrender, Me.MenuItem15, Me.cMNU_GameSupport, Me.cMNU_RegisterInfo})
         '
         'cMNU_RandomPuzzle
         '
         Me.cMNU_RandomPuzzle.Index = 0
         Me.cMNU_RandomPuzzle.Text = "&Random Puzzle"
         '
-        'cMNU_StanardPuzzle
+        'cMNU_StandardPuzzle
         '
-        Me.cMNU_StanardPuzzle.Index = 1
-        Me.cMNU_StanardPuzzle.Text = "&Standard Puzzle"
+        Me.cMNU_StandardPuzzle.Index = 1
+        Me.cMNU_StandardPuzzle.Text = "&Standard Puzzle"
         '
         'MenuItem3
         '

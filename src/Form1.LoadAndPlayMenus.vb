@@ -1,7 +1,7 @@
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Design(c) "
+#Region " Windows Form Designer generated code "
 	Public Sub New()
 		MyBase.New()
 		
@@ -188,7 +188,7 @@ Partial Public Class Form1
 	''' This handler is mirrored by mnu_Play_NewGame_Standard_Click, so a change to one must be made
 	''' to the other.
 	''' </summary>
-	Private Sub cMNU_StanardPuzzle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cMNU_StanardPuzzle.Click
+	Private Sub cMNU_StandardPuzzle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cMNU_StandardPuzzle.Click
 		'---Exit if a void screen is displayed---
 		If Reinstalled = True Or SecurityAlert = True Then
 			Exit Sub

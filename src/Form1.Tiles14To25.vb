@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "pic_09 ~ pic_25 Code"
+#Region "pic_14 ~ pic_25 Code"
     ''' <summary>
     ''' Handles a click on square 14. The board is numbered 1 to 25 row by row, so 14 is row 3,
     ''' column 4, because (3 - 1) * 5 + 4 = 14. Its neighbours are 14 - 5 = 9 above, 13 to the left,

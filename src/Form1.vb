@@ -39,7 +39,7 @@ Partial Public Class Form1
     Friend WithEvents cMNU_RegisterInfo As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
     Friend WithEvents pic_GamePanel As System.Windows.Forms.PictureBox
-    Friend WithEvents cMNU_StanardPuzzle As System.Windows.Forms.MenuItem
+    Friend WithEvents cMNU_StandardPuzzle As System.Windows.Forms.MenuItem
     Friend WithEvents cMNU_RandomPuzzle As System.Windows.Forms.MenuItem
     ''' <summary>
     ''' A ContextMenu only appears for a control whose ContextMenu property refers to it.

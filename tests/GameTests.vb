@@ -77,7 +77,7 @@ Public Class GameTests
     Public Sub StandardGame_FromTheContextMenuShowsTheKeyInOrderFromTheChosenTileSet()
         UI.Run(Sub()
                    TileGraphics = 3
-                   NewGame(MainForm.cMNU_StanardPuzzle)
+                   NewGame(MainForm.cMNU_StandardPuzzle)
                    Assert.Equal(Identity, String.Join(" ", Board("K")))
                    For N = 1 To 25
                        Assert.Same(CType(Form_G_3.Controls("pic_" & (100 + N)), PictureBox).Image, Square(N, "pic_K_").Image)
@@ -572,7 +572,7 @@ Public Class GameTests
                                         Directory.Delete("/Program Files/xTempFiles", True)
                                         Start(FreshInfo.Replace("#TRUE#,500", "#FALSE#,500"), Sub() Assert.True(MainForm.Timer_SecurityAlert.Enabled))
                                         Assert.True(SecurityAlert)
-                                        MainForm.cMNU_StanardPuzzle.PerformClick()
+                                        MainForm.cMNU_StandardPuzzle.PerformClick()
                                         Assert.False(MainForm.Timer_Standard.Enabled)
                                     End Sub))
     End Sub
