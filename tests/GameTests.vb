@@ -1,6 +1,6 @@
 ''' <summary>
-''' One test for each job of ../shared/JOBS.md, through the game's own menus, timers and handlers,
-''' then the rules those jobs rest on. Each test runs on the game's window thread (UI.Run).
+''' One test for each thing a player does, through the game's own menus, timers and handlers,
+''' then the rules those rest on. Each test runs on the game's window thread (UI.Run).
 ''' </summary>
 Public Class GameTests
 
@@ -19,7 +19,6 @@ Public Class GameTests
         Return Enumerable.Range(0, 10).Select(Function(P) Fields(2 * P) & " " & Fields(2 * P + 1)).ToArray()
     End Function
 
-    ' Job 1
     <Fact>
     Public Sub Start_ReadsTheSettingsWritesTheTrialMarkerAndShowsTheWindow()
         UI.Run(Sub() WithoutMarkers(Sub()
@@ -38,7 +37,6 @@ Public Class GameTests
                                     End Sub))
     End Sub
 
-    ' Job 2
     <Fact>
     Public Sub GameName_AsksAgainWhenTooLongAndAnEmptyNameBecomesUnknownPlayer()
         UI.Run(Sub()
@@ -51,7 +49,7 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 3, and the shuffle rules
+    ' Also checks the shuffle rules
     <Fact>
     Public Sub RandomGame_CountsAFreeGameShufflesKeyAndTilesAndStartsTheClock()
         UI.Run(Sub()
@@ -72,7 +70,7 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 4, and the tile set in use
+    ' Also checks the tile set in use
     <Fact>
     Public Sub StandardGame_FromTheContextMenuShowsTheKeyInOrderFromTheChosenTileSet()
         UI.Run(Sub()
@@ -86,7 +84,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 5
     <Fact>
     Public Sub MoveTile_SlidesATileIntoTheBlackSquareCountsTheMoveAndPlaysTheTileSound()
         UI.Run(Sub()
@@ -158,7 +155,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 6
     <Fact>
     Public Sub Win_StopsTheClockScoresUpdatesTheTopTenAndShowsTheWinner()
         UI.Run(Sub()
@@ -221,7 +217,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 7
     <Fact>
     Public Sub Clock_ShowsMinutesAndSecondsCountsMinutesAndStopsAtTheLevelLimit()
         UI.Run(Sub()
@@ -255,7 +250,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 8
     <Fact>
     Public Sub Surrender_AsksThenEndsTheGameAndGivesANoticeOutsideAGame()
         UI.Run(Sub()
@@ -279,7 +273,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 9
     <Fact>
     Public Sub Difficulty_SetsTheLevelAndTheMenuMarksIt()
         UI.Run(Sub()
@@ -290,7 +283,7 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 10, and the settings files: EndGame's order read back by Main's
+    ' Also checks the settings files: EndGame's order read back by Main's
     <Fact>
     Public Sub Exit_SavesTheSettingsThatTheNextStartReadsBack()
         UI.Run(Sub()
@@ -309,7 +302,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 11
     <Fact>
     Public Sub Sound_TurnsOffAndOnAndTheItemTextFollows()
         UI.Run(Sub()
@@ -324,7 +316,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 12
     <Fact>
     Public Sub Graphics_SetsTheTileSetWithTheNoticeForTheFirstARunningOrTheNextGame()
         UI.Run(Sub()
@@ -352,7 +343,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 13
     <Fact>
     Public Sub FrameColor_SwapsTheFramePictures()
         UI.Run(Sub()
@@ -366,7 +356,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 14
     <Fact>
     Public Sub Background_DefaultColourOrTextureShowsOnTheWindow()
         UI.Run(Sub()
@@ -390,7 +379,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 15
     <Fact>
     Public Sub SoundChoices_AreMarkedInTheirMenusAndTheTestItemsPlayThem()
         UI.Run(Sub()
@@ -414,7 +402,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 16
     <Fact>
     Public Sub ChangeGameName_TakesANewNameAndKeepsTheOldOneOnAnEmptyAnswer()
         UI.Run(Sub()
@@ -427,7 +414,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 17
     <Fact>
     Public Sub ViewTopTen_ListsThePlacesOfTheScoresFile()
         UI.Run(Sub()
@@ -445,7 +431,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 18
     <Fact>
     Public Sub ResetTopTen_AsksThenWritesTenEmptyPlaces()
         UI.Run(Sub()
@@ -462,7 +447,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 19
     <Fact>
     Public Sub BrowserSetup_RefusesAnEmptyPathAndSetsTheBrowser()
         UI.Run(Sub()
@@ -473,7 +457,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 20
     <Fact>
     Public Sub WebPages_StartTheBrowserWithTheAddressOrShowTheBrowserAlert()
         UI.Run(Sub()
@@ -492,7 +475,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 21
     <Fact>
     Public Sub KeyID_TellsAnEmptyFieldRefusesTheKeyAndTheCopyStaysUnregistered()
         UI.Run(Sub()
@@ -511,7 +493,7 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 22: the help file beside the program is opened (its stand-in prints its own path)
+    ' The help file beside the program is opened (its stand-in prints its own path)
     <Fact>
     Public Sub HelpContents_OpensTheHelpFileBesideTheProgram()
         UI.Run(Sub()
@@ -523,7 +505,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 23
     <Fact>
     Public Sub About_ShowsTheUnregisteredText()
         UI.Run(Sub()
@@ -534,7 +515,6 @@ Public Class GameTests
                End Sub)
     End Sub
 
-    ' Job 24
     <Fact>
     Public Sub Trial_TheLastFreeGameEndsTheTrialAndNoGameStartsAfterIt()
         UI.Run(Sub()
