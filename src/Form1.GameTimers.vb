@@ -103,11 +103,9 @@ Partial Public Class Form1
         strTemp = Str(TotalBonus)        ' Trailing space in front
         ' Str leaves a blank sign position in front of zero or positive numbers, so 120 becomes "
         ' 120"; Trim turns it back into "120" for the label.
-        strTemp1 = Trim(strTemp)         ' Take off trailing space
-        lbl_Bonus.Text = strTemp1
+        lbl_Bonus.Text = Trim(strTemp)   ' Take off trailing space
         strTemp = Str(Score)             ' Trailing space in front
-        strTemp2 = Trim(strTemp)         ' Take off trailing space
-        lbl_Score.Text = strTemp2
+        lbl_Score.Text = Trim(strTemp)   ' Take off trailing space
 
         '* According to site preference play the corresponding wav file
 
@@ -115,8 +113,7 @@ Partial Public Class Form1
             ' Only WinSound values 2, 3 and 4 pick a sound; any other value plays nothing, but the
             ' win window is still shown.
             Case 2 ' Played just a touch less than the previous wav file (clap.wav)
-                ' Sound is compared with a local True; a False setting skips the wav file but not
-                ' the rest of the tick.
+                ' With Sound off the wav file is skipped, but not the rest of the tick.
                 If Sound Then
                     ' WAV_FileName is assigned before PlayWAVfile, which takes no argument.
                     WAV_FileName = "clap.wav"

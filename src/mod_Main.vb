@@ -40,8 +40,6 @@ Module mod_Main
     '
     Public strChar As String
     Public strTemp As String
-    Public strTemp1 As String
-    Public strTemp2 As String
     Public SqTemp1 As String
     Public SqTemp2 As String
     Public I As Integer                                             'Loop Counter - First Dimension
