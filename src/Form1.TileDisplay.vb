@@ -26,19 +26,6 @@ Partial Public Class Form1
         ElseIf TileGraphics = 6 Then
             pic_01.Image = Form_G_6.pic_01.Image
         End If
-        If TileGraphics = 1 Then
-            pic_01.Image = Form_G_1.pic_01.Image
-        ElseIf TileGraphics = 2 Then
-            pic_01.Image = Form_G_2.pic_01.Image
-        ElseIf TileGraphics = 3 Then
-            pic_01.Image = Form_G_3.pic_01.Image
-        ElseIf TileGraphics = 4 Then
-            pic_01.Image = Form_G_4.pic_01.Image
-        ElseIf TileGraphics = 5 Then
-            pic_01.Image = Form_G_5.pic_01.Image
-        ElseIf TileGraphics = 6 Then
-            pic_01.Image = Form_G_6.pic_01.Image
-        End If
         ' Each block below follows the pattern of tile 1 for the next tile: six branches, one per
         ' set form.
         If TileGraphics = 1 Then
